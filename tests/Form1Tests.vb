@@ -14,12 +14,16 @@ Public Class Form1Tests
         Return form
     End Function
 
+    Private Shared Function Find(form As Form, name As String) As Control
+        Return form.Controls.Find(name, True)(0)
+    End Function
+
     Private Shared Function Text(form As Form, name As String) As String
-        Return form.Controls.Find(name, True)(0).Text
+        Return Find(form, name).Text
     End Function
 
     Private Shared Sub Click(form As Form, name As String)
-        DirectCast(form.Controls.Find(name, True)(0), Button).PerformClick()
+        DirectCast(Find(form, name), Button).PerformClick()
         Application.DoEvents()
     End Sub
 
@@ -42,11 +46,11 @@ Public Class Form1Tests
     <Fact>
     Public Sub ConvertGivesExactInchesPastInt64AndZeroForText()
         Using form = ShowForm()
-            form.Controls.Find("txtLightYears", True)(0).Text = "100"
+            Find(form, "txtLightYears").Text = "100"
             Click(form, "btnToInches")
             Assert.Equal("37,246,174,852,220,916,300", Text(form, "txtInches"))
 
-            form.Controls.Find("txtLightYears", True)(0).Text = "far"
+            Find(form, "txtLightYears").Text = "far"
             Click(form, "btnToInches")
             Assert.Equal("0", Text(form, "txtInches"))
         End Using
