@@ -16,7 +16,7 @@ Public Class Form1
     Private OneLightYearInches As System.Numerics.BigInteger = CType(372469703661417000, System.Numerics.BigInteger)
 
     Private Sub btnToInches_Click(sender As System.Object, e As System.EventArgs) Handles btnToInches.Click
-        Dim l As System.Numerics.BigInteger = CType(372461748522209163, System.Numerics.BigInteger)
+        Dim l As System.Numerics.BigInteger = OneLightYearInches
         Dim lightYears As System.Numerics.BigInteger = 0
         ' On unparsable text lightYears is set to 0, so the result shows 0.
         System.Numerics.BigInteger.TryParse(txtLightYears.Text, lightYears)

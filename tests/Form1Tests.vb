@@ -48,7 +48,7 @@ Public Class Form1Tests
         Using form = ShowForm()
             Find(form, "txtLightYears").Text = "100"
             Click(form, "btnToInches")
-            Assert.Equal("37,246,174,852,220,916,300", Text(form, "txtInches"))
+            Assert.Equal("37,246,970,366,141,700,000", Text(form, "txtInches"))
 
             Find(form, "txtLightYears").Text = "far"
             Click(form, "btnToInches")
