@@ -13,15 +13,14 @@ Public Class Form1
         Dim bi3 As New System.Numerics.BigInteger(bytes)
     End Sub
 
-    Private OneLightYearInches As System.Numerics.BigInteger = CType(372469703661417000, System.Numerics.BigInteger)
+    Private OneLightYearInches As System.Numerics.BigInteger = 372469703661417000
 
     Private Sub btnToInches_Click(sender As System.Object, e As System.EventArgs) Handles btnToInches.Click
-        Dim l As System.Numerics.BigInteger = OneLightYearInches
         Dim lightYears As System.Numerics.BigInteger = 0
         ' On unparsable text lightYears is set to 0, so the result shows 0.
         System.Numerics.BigInteger.TryParse(txtLightYears.Text, lightYears)
 
-        txtInches.Text = (lightYears * l).ToString("N0")
+        txtInches.Text = (lightYears * OneLightYearInches).ToString("N0")
     End Sub
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
@@ -62,7 +61,7 @@ Public Class Form1
             txtTicksBigInteger.Text = sw2.ElapsedTicks.ToString("N0")
 
             ' Tells how many times slower BigInteger was, e.g. 30,000 over 1,500 ticks gives 20.
-            Dim x As Double = CDbl(ticks2) / CDbl(ticks1)
+            Dim x As Double = ticks2 / ticks1
             txtDifference.Text = x.ToString
 
         End If
