@@ -28,7 +28,7 @@ Public Class Form1
 
         Dim r As New Random
         ' NextDouble is below 1, so n stays between 0 and Int32.MaxValue.
-        Dim n As Long = CLng(r.NextDouble() * 2147483647)
+        Dim n As Long = CLng(r.NextDouble() * Int32.MaxValue)
         txtRandomInt32.Text = n.ToString("N0")
 
         Dim acc As Int64 = 0
