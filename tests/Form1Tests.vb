@@ -63,9 +63,9 @@ Public Class Form1Tests
             Dim n = Long.Parse(Text(form, "txtRandomInt32"), NumberStyles.AllowThousands)
             Dim ticksInt64 = Long.Parse(Text(form, "txtTicksInt64"), NumberStyles.AllowThousands)
             Dim ticksBigInteger = Long.Parse(Text(form, "txtTicksBigInteger"), NumberStyles.AllowThousands)
-            Assert.InRange(n, 0L, 2147483647L)
+            Assert.InRange(n, 0L, Int32.MaxValue)
             Assert.True(ticksInt64 > 0 AndAlso ticksBigInteger > 0)
-            Assert.Equal((CDbl(ticksBigInteger) / CDbl(ticksInt64)).ToString(), Text(form, "txtDifference"))
+            Assert.Equal((ticksBigInteger / ticksInt64).ToString(), Text(form, "txtDifference"))
         End Using
     End Sub
 
