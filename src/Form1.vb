@@ -61,8 +61,8 @@ Public Class Form1
             txtTicksBigInteger.Text = sw2.ElapsedTicks.ToString("N0")
 
             ' Tells how many times slower BigInteger was, e.g. 30,000 over 1,500 ticks gives 20.
-            Dim x As Double = ticks2 / ticks1
-            txtDifference.Text = x.ToString
+            Dim difference As Double = ticks2 / ticks1
+            txtDifference.Text = difference.ToString
 
         End If
 
